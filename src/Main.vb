@@ -30,6 +30,8 @@ Friend Class Main
         ' Any failed step, such as renaming onto an existing name, is skipped silently and the
         ' loop continues.
         On Error Resume Next
+        ' Nothing is kept from an earlier click, so a folder that can't be opened or listed renames nothing.
+        MyFolder = Nothing : A1 = Nothing : F1 = Nothing
 
         ' Val reads only leading digits, so "12a" gives 12 and blank text gives 0.
         X = Val(StartIndex.Text) : MyFolder = MyFSO.GetFolder(FOLD.Text)
@@ -71,6 +73,7 @@ Friend Class Main
 
         If FOLD.Text = "" Then Exit Sub
         On Error Resume Next
+        MyFolder = Nothing : A1 = Nothing : F1 = Nothing
 
         MyFolder = MyFSO.GetFolder(FOLD.Text)
 

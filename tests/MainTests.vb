@@ -17,15 +17,18 @@ Public Class MainTests
                IO.Directory.GetDirectories(Root).Select(Function(P) IO.Path.GetFileName(P) & "/").OrderBy(Function(N) N, StringComparer.Ordinal)).ToArray()
     End Function
 
-    ' Shows the form, sets its boxes, picks Files or Folders and clicks the button.
+    ' Shows the form, sets its boxes, picks Files or Folders and clicks the button; given a Later path, puts it
+    ' in the Folder box and clicks once more.
     Private Shared Sub Click(ByVal Root As String, ByVal Button As Func(Of Main, Windows.Forms.Button), ByVal Folders As Boolean,
-                             Optional ByVal Index As String = "0", Optional ByVal Find As String = "", Optional ByVal Replacement As String = "", Optional ByVal Prefix As String = "")
+                             Optional ByVal Index As String = "0", Optional ByVal Find As String = "", Optional ByVal Replacement As String = "", Optional ByVal Prefix As String = "",
+                             Optional ByVal Later As String = Nothing)
         Using Form As New Main()
             Form.Show()
             Form.FOLD.Text = Root : Form.StartIndex.Text = Index
             Form.REP.Text = Find : Form.WIT.Text = Replacement : Form.PFX.Text = Prefix
             If Folders Then Form.RadioButton2.Checked = True Else Form.RadioButton1.Checked = True
             Button(Form).PerformClick()
+            If Later IsNot Nothing Then Form.FOLD.Text = Later : Button(Form).PerformClick()
         End Using
     End Sub
 
@@ -76,6 +79,9 @@ Public Class MainTests
         ' Start Index counts from its leading digits.
         Click(Root, Function(F) F.Button1, False, Index:="12a")
         Assert.Equal({"012 a.txt"}, Listing(Root))
+        ' A folder that is gone by the next click leaves the last run's folder as it was.
+        Click(Root, Function(F) F.Button1, False, Later:=Root & "-gone")
+        Assert.Equal({"000 012 a.txt"}, Listing(Root))
     End Sub
 
     <Fact>
@@ -88,6 +94,9 @@ Public Class MainTests
         ' With Replace empty only the prefix goes on.
         Click(Root, Function(F) F.Button2, False, Replacement:="x", Prefix:="p")
         Assert.Equal({"px.txt", "pxz.txt", "py.txt"}, Listing(Root))
+        ' A folder that is gone by the next click leaves the last run's folder as it was.
+        Click(Root, Function(F) F.Button2, False, Prefix:="q", Later:=Root & "-gone")
+        Assert.Equal({"qpx.txt", "qpxz.txt", "qpy.txt"}, Listing(Root))
     End Sub
 
 End Class
