@@ -1,8 +1,8 @@
 Friend Class Main
-    Dim MyFSO As New Scripting.FileSystemObject, MyFolder As Scripting.Folder, A1 As Scripting.File, A2 As String = ""
-    Dim F1 As Scripting.Folder, F2 As String = ""
+    Dim MyFSO As New Scripting.FileSystemObject, MyFolder As Scripting.Folder, MyFile As Scripting.File, FileName As String = ""
+    Dim SubFolder As Scripting.Folder, FolderName As String = ""
 
-    Dim X As Integer = 0, X1 As String = ""
+    Dim Index As Integer = 0, Number As String = ""
 
     Private Sub Main_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -31,21 +31,21 @@ Friend Class Main
         ' loop continues.
         On Error Resume Next
         ' Nothing is kept from an earlier click, so a folder that can't be opened or listed renames nothing.
-        MyFolder = Nothing : A1 = Nothing : F1 = Nothing
+        MyFolder = Nothing : MyFile = Nothing : SubFolder = Nothing
 
         ' Val reads only leading digits, so "12a" gives 12 and blank text gives 0.
-        X = Val(StartIndex.Text) : MyFolder = MyFSO.GetFolder(FOLD.Text)
+        Index = Val(StartIndex.Text) : MyFolder = MyFSO.GetFolder(FOLD.Text)
 
         If RadioButton1.Checked Then
 
-            For Each A1 In MyFolder.Files
+            For Each MyFile In MyFolder.Files
 
-                A2 = A1.Name : X1 = X.ToString
+                FileName = MyFile.Name : Number = Index.ToString
 
                 ' Pads to at least three digits, so 7 becomes "007" and 1234 stays "1234".
-                While Len(X1) < 3 : X1 = "0" & X1 : End While
+                While Len(Number) < 3 : Number = "0" & Number : End While
 
-                A2 = X1 & " " & A2 : A1.Name = A2 : X += 1
+                FileName = Number & " " & FileName : MyFile.Name = FileName : Index += 1
 
             Next
 
@@ -53,15 +53,15 @@ Friend Class Main
 
         If RadioButton2.Checked Then
 
-            For Each F1 In MyFolder.SubFolders
+            For Each SubFolder In MyFolder.SubFolders
 
-                F2 = F1.Name
+                FolderName = SubFolder.Name
 
-                X1 = X.ToString
+                Number = Index.ToString
 
-                While Len(X1) < 3 : X1 = "0" & X1 : End While
+                While Len(Number) < 3 : Number = "0" & Number : End While
 
-                F2 = X1 & " " & F2 : F1.Name = F2 : X += 1
+                FolderName = Number & " " & FolderName : SubFolder.Name = FolderName : Index += 1
 
             Next
 
@@ -73,45 +73,45 @@ Friend Class Main
 
         If FOLD.Text = "" Then Exit Sub
         On Error Resume Next
-        MyFolder = Nothing : A1 = Nothing : F1 = Nothing
+        MyFolder = Nothing : MyFile = Nothing : SubFolder = Nothing
 
         MyFolder = MyFSO.GetFolder(FOLD.Text)
 
         If RadioButton1.Checked Then
 
-            For Each A1 In MyFolder.Files
+            For Each MyFile In MyFolder.Files
 
-                A2 = A1.Name
+                FileName = MyFile.Name
 
                 ' Replacing is skipped when the search text is empty, since String.Replace throws
                 ' on an empty old value.
                 If REP.Text = "" Then
-                ElseIf A2.Contains(REP.Text) Then
-                    A2 = A2.Replace(REP.Text, WIT.Text)
+                ElseIf FileName.Contains(REP.Text) Then
+                    FileName = FileName.Replace(REP.Text, WIT.Text)
                 End If
 
                 ' The prefix is added after replacing, so the search never changes it.
-                If PFX.Text <> "" Then A2 = PFX.Text & A2
+                If PFX.Text <> "" Then FileName = PFX.Text & FileName
 
-                A1.Name = A2
+                MyFile.Name = FileName
 
             Next
         End If
 
         If RadioButton2.Checked Then
 
-            For Each F1 In MyFolder.SubFolders
+            For Each SubFolder In MyFolder.SubFolders
 
-                F2 = F1.Name
+                FolderName = SubFolder.Name
 
                 If REP.Text = "" Then
-                ElseIf F2.Contains(REP.Text) Then
-                    F2 = F2.Replace(REP.Text, WIT.Text)
+                ElseIf FolderName.Contains(REP.Text) Then
+                    FolderName = FolderName.Replace(REP.Text, WIT.Text)
                 End If
 
-                If PFX.Text <> "" Then F2 = PFX.Text & F2
+                If PFX.Text <> "" Then FolderName = PFX.Text & FolderName
 
-                F1.Name = F2
+                SubFolder.Name = FolderName
 
             Next
         End If
